@@ -1,0 +1,46 @@
+Public Class Form1
+    Private Sub Wheight_TextChanged(sender As Object, e As EventArgs) Handles Wheight.TextChanged
+
+    End Sub
+
+    Private Sub Label9_Click(sender As Object, e As EventArgs) Handles Label9.Click
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Restores the designer defaults; keep this 24 equal to SpecW's initial text.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Wheight.Text = ""
+        SpecW.Text = "24"
+        Slope.Text = ""
+        Stable.Text = ""
+        Weight.Text = ""
+
+    End Sub
+
+    Private Sub SpecW_TextChanged(sender As Object, e As EventArgs) Handles SpecW.TextChanged
+
+    End Sub
+
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim C1, C2, C3, C4 As Double
+
+        ' Parse throws on empty or non-numeric text, as left by reset, and reads decimals in the
+        ' current culture.
+        C1 = Double.Parse(Wheight.Text)
+        C2 = Double.Parse(SpecW.Text)
+        C3 = Double.Parse(Slope.Text)
+        C4 = Double.Parse(Stable.Text)
+
+
+        Dim A As Wave = New Wave()
+        A.Hudson(C1, C2, C3, C4)
+        Weight.Text = A.W.ToString("f2")
+
+    End Sub
+End Class
