@@ -1,0 +1,46 @@
+' Drives Form1 through its own buttons, as a user does; PerformClick needs a shown form.
+Public Class Form1Tests
+
+    Private Shared Function Shown() As Hudson.Form1
+        Dim f As New Hudson.Form1()
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub Click(f As Form, name As String)
+        CType(f.Controls(name), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ComputeShowsWeightWithTwoDecimals()
+        Using f = Shown()
+            f.Controls("Wheight").Text = "2"
+            f.Controls("Slope").Text = "0.5"
+            f.Controls("Stable").Text = "8"
+            Click(f, "Button1")
+            Assert.Equal("4.60", f.Controls("Weight").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsInputsAndRestoresUnitWeight()
+        Using f = Shown()
+            For Each name In {"Wheight", "SpecW", "Slope", "Stable", "Weight"}
+                f.Controls(name).Text = "9"
+            Next
+            Click(f, "Button2")
+            For Each name In {"Wheight", "Slope", "Stable", "Weight"}
+                Assert.Equal("", f.Controls(name).Text)
+            Next
+            Assert.Equal("24", f.Controls("SpecW").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComputeWithEmptyFieldThrows()
+        Using f = Shown()
+            Assert.Throws(Of FormatException)(Sub() Click(f, "Button1"))
+            Assert.Equal("", f.Controls("Weight").Text)
+        End Using
+    End Sub
+End Class
