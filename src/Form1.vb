@@ -30,12 +30,15 @@ Public Class Form1
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         Dim C1, C2, C3, C4 As Double
 
-        ' Parse throws on empty or non-numeric text, as left by reset, and reads decimals in the
+        ' TryParse fails on empty or non-numeric text, as left by reset, and reads decimals in the
         ' current culture.
-        C1 = Double.Parse(Wheight.Text)
-        C2 = Double.Parse(SpecW.Text)
-        C3 = Double.Parse(Slope.Text)
-        C4 = Double.Parse(Stable.Text)
+        If Not (Double.TryParse(Wheight.Text, C1) And
+                Double.TryParse(SpecW.Text, C2) And
+                Double.TryParse(Slope.Text, C3) And
+                Double.TryParse(Stable.Text, C4)) Then
+            MessageBox.Show("請輸入數值")
+            Exit Sub
+        End If
 
 
         Dim A As Wave = New Wave()

@@ -36,10 +36,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' The prompt is modal; a timer ticking inside its loop closes it.
     <Fact>
-    Public Sub ComputeWithEmptyFieldThrows()
-        Using f = Shown()
-            Assert.Throws(Of FormatException)(Sub() Click(f, "Button1"))
+    Public Sub ComputeWithEmptyFieldPrompts()
+        Using f = Shown(), t As New Timer With {.Interval = 100}
+            Dim prompts = 0
+            AddHandler t.Tick, Sub()
+                                   For Each o As Form In Application.OpenForms
+                                       If o IsNot f Then prompts += 1 : o.Close() : Exit For
+                                   Next
+                               End Sub
+            t.Start()
+            Click(f, "Button1")
+            Assert.Equal(1, prompts)
             Assert.Equal("", f.Controls("Weight").Text)
         End Using
     End Sub
