@@ -25,7 +25,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Wheight = New System.Windows.Forms.TextBox()
+        Me.WaveHeight = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.SpecW = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -80,14 +80,14 @@ Partial Class Form1
         Me.Label4.TabIndex = 3
         Me.Label4.Text = "外海波高(m)H13="
         '
-        'Wheight
+        'WaveHeight
         '
-        Me.Wheight.BackColor = System.Drawing.SystemColors.Info
-        Me.Wheight.Location = New System.Drawing.Point(140, 65)
-        Me.Wheight.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.Wheight.Name = "Wheight"
-        Me.Wheight.Size = New System.Drawing.Size(53, 23)
-        Me.Wheight.TabIndex = 4
+        Me.WaveHeight.BackColor = System.Drawing.SystemColors.Info
+        Me.WaveHeight.Location = New System.Drawing.Point(140, 65)
+        Me.WaveHeight.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
+        Me.WaveHeight.Name = "WaveHeight"
+        Me.WaveHeight.Size = New System.Drawing.Size(53, 23)
+        Me.WaveHeight.TabIndex = 4
         '
         'Label6
         '
@@ -214,7 +214,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.SpecW)
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Wheight)
+        Me.Controls.Add(Me.WaveHeight)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -231,7 +231,7 @@ Partial Class Form1
     Friend WithEvents Label2 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents Wheight As TextBox
+    Friend WithEvents WaveHeight As TextBox
     Friend WithEvents Label6 As Label
     Friend WithEvents SpecW As TextBox
     Friend WithEvents Label7 As Label

@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub Wheight_TextChanged(sender As Object, e As EventArgs) Handles Wheight.TextChanged
+    Private Sub WaveHeight_TextChanged(sender As Object, e As EventArgs) Handles WaveHeight.TextChanged
 
     End Sub
 
@@ -15,7 +15,7 @@ Public Class Form1
     ''' Restores the designer defaults; keep this 24 equal to SpecW's initial text.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Wheight.Text = ""
+        WaveHeight.Text = ""
         SpecW.Text = "24"
         Slope.Text = ""
         Stable.Text = ""
@@ -32,7 +32,7 @@ Public Class Form1
 
         ' TryParse fails on empty or non-numeric text, as left by reset, and reads decimals in the
         ' current culture.
-        If Not (Double.TryParse(Wheight.Text, C1) And
+        If Not (Double.TryParse(WaveHeight.Text, C1) And
                 Double.TryParse(SpecW.Text, C2) And
                 Double.TryParse(Slope.Text, C3) And
                 Double.TryParse(Stable.Text, C4)) Then

@@ -14,7 +14,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ComputeShowsWeightWithTwoDecimals()
         Using f = Shown()
-            f.Controls("Wheight").Text = "2"
+            f.Controls("WaveHeight").Text = "2"
             f.Controls("Slope").Text = "0.5"
             f.Controls("Stable").Text = "8"
             Click(f, "Button1")
@@ -25,11 +25,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub ResetClearsInputsAndRestoresUnitWeight()
         Using f = Shown()
-            For Each name In {"Wheight", "SpecW", "Slope", "Stable", "Weight"}
+            For Each name In {"WaveHeight", "SpecW", "Slope", "Stable", "Weight"}
                 f.Controls(name).Text = "9"
             Next
             Click(f, "Button2")
-            For Each name In {"Wheight", "Slope", "Stable", "Weight"}
+            For Each name In {"WaveHeight", "Slope", "Stable", "Weight"}
                 Assert.Equal("", f.Controls(name).Text)
             Next
             Assert.Equal("24", f.Controls("SpecW").Text)
