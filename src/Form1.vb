@@ -27,7 +27,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim C1, C2, C3, C4 As Double
 
         ' TryParse fails on empty or non-numeric text, as left by reset, and reads decimals in the
