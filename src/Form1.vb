@@ -28,21 +28,21 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim C1, C2, C3, C4 As Double
+        Dim H, rr, alfa, KD As Double
 
         ' TryParse fails on empty or non-numeric text, as left by reset, and reads decimals in the
         ' current culture.
-        If Not (Double.TryParse(WaveHeight.Text, C1) And
-                Double.TryParse(SpecW.Text, C2) And
-                Double.TryParse(Slope.Text, C3) And
-                Double.TryParse(Stable.Text, C4)) Then
+        If Not (Double.TryParse(WaveHeight.Text, H) And
+                Double.TryParse(SpecW.Text, rr) And
+                Double.TryParse(Slope.Text, alfa) And
+                Double.TryParse(Stable.Text, KD)) Then
             MessageBox.Show("請輸入數值")
             Exit Sub
         End If
 
 
         Dim A As Wave = New Wave()
-        A.Hudson(C1, C2, C3, C4)
+        A.Hudson(H, rr, alfa, KD)
         Weight.Text = A.W.ToString("f2")
 
     End Sub
